@@ -35,6 +35,7 @@ Partial Class PAGEPERSONNELLE
         Me.Button7 = New System.Windows.Forms.Button()
         Me.Button8 = New System.Windows.Forms.Button()
         Me.Button9 = New System.Windows.Forms.Button()
+        Me.Button10 = New System.Windows.Forms.Button()
         Me.Button11 = New System.Windows.Forms.Button()
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
@@ -175,6 +176,15 @@ Partial Class PAGEPERSONNELLE
         Me.Button9.Text = "NOS PARTENAIRES"
         Me.Button9.UseVisualStyleBackColor = True
         '
+        'Button10
+        '
+        Me.Button10.Location = New System.Drawing.Point(1136, 28)
+        Me.Button10.Name = "Button10"
+        Me.Button10.Size = New System.Drawing.Size(123, 23)
+        Me.Button10.TabIndex = 24
+        Me.Button10.Text = "REUNIONS"
+        Me.Button10.UseVisualStyleBackColor = True
+        '
         'Button11
         '
         Me.Button11.Location = New System.Drawing.Point(1136, -2)
@@ -189,6 +199,7 @@ Partial Class PAGEPERSONNELLE
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1264, 466)
+        Me.Controls.Add(Me.Button10)
         Me.Controls.Add(Me.Button11)
         Me.Controls.Add(Me.Button9)
         Me.Controls.Add(Me.Button8)
@@ -227,6 +238,7 @@ Partial Class PAGEPERSONNELLE
     Friend WithEvents Button7 As System.Windows.Forms.Button
     Friend WithEvents Button8 As System.Windows.Forms.Button
     Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
     Friend WithEvents Button11 As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
 End Class

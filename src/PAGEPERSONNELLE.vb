@@ -135,7 +135,7 @@ Public Class PAGEPERSONNELLE
         MessageBox.Show("Jeuxvideo.com, Noelshack, Numéricable, Free, SFR, Société Hackthis, Motion Twin, Mojang, Blizzard Entertainment, Ankama Games, Rare, Midi-libre, Le Figaro, Valve, Microsoft et IO Interactive.")
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Me.Hide()
         REUNIONS.Show()
     End Sub
